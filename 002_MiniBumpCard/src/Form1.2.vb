@@ -5,6 +5,43 @@ Imports System.Runtime.InteropServices
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    ' Window titles, read and set by RenameToVzones and UndoRenameVzones.
+    Private Declare Function FindWindow Lib "user32" Alias "FindWindowA" (ByVal lpClassName As String, ByVal lpWindowName As String) As Integer
+    Private Declare Function SetWindowText Lib "user32" Alias "SetWindowTextA" (ByVal hwnd As Integer, ByVal lpString As String) As Integer
+    Private Declare Function SendMessageByNum Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
+    Private Declare Function SendMessageByString Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As String) As Integer
+    Private Const WM_GETTEXT As Integer = &HD
+    Private Const WM_GETTEXTLENGTH As Integer = &HE
+
+    ''' <summary>
+    ''' Waits the given seconds while the window keeps responding.
+    ''' </summary>
+    Private Sub Delay(ByVal seconds As Double)
+        Dim endTime As Date = Now.AddSeconds(seconds)
+        Do While Now < endTime
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Sends the round's result as the Send button does.
+    ''' </summary>
+    Private Sub AutoSend()
+        btnSend_MouseClick(btnSend, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+    End Sub
+
+    ''' <summary>
+    ''' The spin text's encoding on the wire: Base64 of its UTF-8 bytes, which holds no "|".
+    ''' </summary>
+    Private Function EncryptSpin(ByVal spin As String) As String
+        Return Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(spin))
+    End Function
+
+    Private Function DecryptSpin(ByVal spin As String) As String
+        Return System.Text.Encoding.UTF8.GetString(Convert.FromBase64String(spin))
+    End Function
+
     ''' <summary>
     ''' True when the main diagonal from (0,0) forms five alike. The walk stops at the first empty,
     ''' black or bully cell. Rainbows count as any color.

@@ -36,10 +36,85 @@ Partial Public Class Form1
     ''' </summary>
     Public Shared Property bully As Image
 
+    ' The five spin holders, and the 5 by 5 board with the row as the first index.
+    Private picMarbles(4) As PictureBox
+    Private picGrid(4, 4) As PictureBox
+    Private picMarbleSelected As PictureBox
+
+    Private bumpFlag As Boolean
+    Private flagBoardFull As Boolean
+    Private WorldNotFound As Boolean
+    Private counterSend As Integer
+
+    ' This round's result, sent to the host.
+    Private currentPoints As Integer
+    Private currentBumps As Integer
+    Private currentBlacks As Integer
+    Private currentRainbows As Integer
+    Private currentBullies As Integer
+
+    ' What the host's last spin held.
+    Private blackMarbles As Integer
+    Private rainbowMarbles As Integer
+    Private bullyMarbles As Integer
+    Private spinMarbles As String
+    Private lastChar As String
+
+    ''' <summary>
+    ''' The image for a marble code as GetBoardBalls writes it.
+    ''' </summary>
+    Private Function GetMarbleImage(ByVal code As Integer) As Image
+        Select Case code
+            Case 0 : Return blueMarble
+            Case 1 : Return greenMarble
+            Case 2 : Return orangeMarble
+            Case 3 : Return purpleMarble
+            Case 4 : Return redMarble
+            Case 5 : Return yellowMarble
+            Case 6 : Return blackMarble
+            Case 7 : Return rainbowMarble
+            Case 8 : Return bully
+        End Select
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' The color name of one of the marble images.
+    ''' </summary>
+    Private Function GetMarbleImageColor(ByVal image As Image) As String
+        If image Is Nothing Then Return ""
+        If image Is blueMarble Then Return "blue"
+        If image Is greenMarble Then Return "green"
+        If image Is orangeMarble Then Return "orange"
+        If image Is purpleMarble Then Return "purple"
+        If image Is redMarble Then Return "red"
+        If image Is yellowMarble Then Return "yellow"
+        If image Is blackMarble Then Return "black"
+        If image Is rainbowMarble Then Return "rainbow"
+        If image Is bully Then Return "bully"
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' The points of a marble image, as the legend on the form gives them.
+    ''' </summary>
+    Private Function GetMarbleImageColorPoint(ByVal image As Image) As Integer
+        Select Case GetMarbleImageColor(image)
+            Case "red" : Return 500
+            Case "green" : Return 450
+            Case "blue" : Return 400
+            Case "purple" : Return 350
+            Case "yellow" : Return 300
+            Case "orange" : Return 250
+            Case "rainbow" : Return 1000
+        End Select
+        Return 0
+    End Function
+
     ''' <summary>
     ''' When the form is loading
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ResetToolStripMenuItem.Enabled = False
         Dim i As Integer
         Dim j As Integer
@@ -206,7 +281,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' When the form is closing
     ''' </summary>
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Dim dret As String
         Dim temp As String
         Dim response As DialogResult

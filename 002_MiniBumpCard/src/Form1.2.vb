@@ -159,11 +159,11 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub AboutBumpCardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AboutBumpCardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutBumpCardToolStripMenuItem.Click
         Form2.ShowDialog()
     End Sub
 
-    Private Sub AlwaysOnTopToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AlwaysOnTopToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlwaysOnTopToolStripMenuItem.Click
         If AlwaysOnTopToolStripMenuItem.Checked = False Then
             AlwaysOnTopToolStripMenuItem.Checked = True
             Me.TopMost = True
@@ -179,7 +179,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub btnSend_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnSend_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnSend.MouseClick
 
         ' Bump stays enabled until a marble has been bumped and points chosen, so sending is
         ' refused before then.
@@ -234,7 +234,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnRegister_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnRegister_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnRegister.MouseClick
 
         ResetToolStripMenuItem.Enabled = True
         Dim NewText As Object = New String(vbNullChar, 32678)
@@ -291,17 +291,17 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub btnWTG_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnWTG_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnWTG.MouseClick
         DapiSpeak("WTG ´", 5000)
 
     End Sub
 
-    Private Sub btnGoodLuck_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnGoodLuck_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnGoodLuck.MouseClick
         DapiSpeak("Good Luck Everyone ´", 5000)
 
     End Sub
 
-    Private Sub btnTYHost_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnTYHost_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnTYHost.MouseClick
 
         If Me.RichTextBox2.Text = "Host" Then
             Dim MyMessageBox As String = "Host not found!"
@@ -401,7 +401,7 @@ Partial Public Class Form1
 
     End Function
 
-    Private Sub SoundsOnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SoundsOnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SoundsOnToolStripMenuItem.Click
         If SoundsOnToolStripMenuItem.Checked = False Then
             SoundsOnToolStripMenuItem.Checked = True
             My.Settings.SoundsOn = "Yes"
@@ -413,11 +413,57 @@ Partial Public Class Form1
             My.Settings.Save()
         End If
     End Sub
-    Private Sub AboutBumpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AutoSendToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoSendToolStripMenuItem.Click
+        ' picGrid_Click reads the Send caption as the auto-send test, so it changes with the check.
+        If AutoSendToolStripMenuItem.Checked = False Then
+            AutoSendToolStripMenuItem.Checked = True
+            btnSend.Text = "Auto Send"
+            My.Settings.AutoSendOn = "Yes"
+            My.Settings.Save()
+        Else
+            AutoSendToolStripMenuItem.Checked = False
+            btnSend.Text = "Send"
+            My.Settings.AutoSendOn = "No"
+            My.Settings.Save()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Puts the card back where Form1_Load leaves it, so the player can register again.
+    ''' </summary>
+    Private Sub ResetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetToolStripMenuItem.Click
+        ClearBoardAndMarbles()
+        If picMarbleSelected IsNot Nothing Then picMarbleSelected.BorderStyle = BorderStyle.None
+        picMarbleSelected = Nothing
+        bumpFlag = False
+        flagBoardFull = False
+        lblRound.Text = CStr(0)
+        lblBumps.Text = CStr(0)
+        lblPoints.Text = CStr(0)
+        lblBully.Text = CStr(0)
+        currentPoints = 0
+        currentBumps = 0
+        currentBlacks = 0
+        currentRainbows = 0
+        currentBullies = 0
+        counterSend = 0
+        Me.RichTextBox2.Text = "Host"
+        My.Settings.StartRound = 0
+        Timer1.Enabled = False
+        btnBump.Text = "Bump"
+        btnRegister.Enabled = True
+        btnRegister.Select()
+        btnGet.Enabled = False
+        btnSend.Enabled = False
+        btnBump.Enabled = False
+        ResetToolStripMenuItem.Enabled = False
+    End Sub
+
+    Private Sub AboutBumpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutBumpToolStripMenuItem.Click
         Form2.ShowDialog()
     End Sub
 
-    Private Sub ExitToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExitToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem2.Click, ExitToolStripMenuItem.Click
         Me.Close()
 
     End Sub
@@ -458,7 +504,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnGet_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnGet_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnGet.MouseClick
 
         getRound()
         ' When the shown round still equals the newly announced round, this round's marbles have
@@ -602,26 +648,26 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub WTGDPWinnersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WTGDPWinnersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WTGDPWinnersToolStripMenuItem.Click
         DapiSpeak("WTG DP Winners ´", 5000)
     End Sub
 
-    Private Sub WTGWinnersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WTGWinnersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WTGWinnersToolStripMenuItem.Click
         DapiSpeak("WTG Winners ´", 5000)
 
     End Sub
 
-    Private Sub GLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GLToolStripMenuItem.Click
         DapiSpeak("Good Luck ´", 5000)
 
     End Sub
 
-    Private Sub btnBump_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnBump_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnBump.MouseClick
         Form4.ShowDialog()
 
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
         ' Each tick swaps between "Bump" and blank text, which makes the button blink.
         If btnBump.Text = "Bump" Then
@@ -737,7 +783,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub AwwwwwToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AwwwwwToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AwwwwwToolStripMenuItem.Click
         DapiSpeak("Awwwww", 5000)
 
     End Sub

@@ -9,6 +9,7 @@ Public MustInherit Class World
 
     Protected Sub New()
         Directory.CreateDirectory(Folder)
+        Mini_Bump_Card.My.MySettings.Default.Reset()
         Environment.SetEnvironmentVariable("DAPI_WORLD", Folder)
     End Sub
 
@@ -49,6 +50,47 @@ Public MustInherit Class World
     Protected Shared Sub MouseClick(ByVal c As Control)
         GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
     End Sub
+
+    Protected Shared Sub Click(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Opens the card and registers with the host Dealer.</summary>
+    Protected Sub Register()
+        Say("Dealer: ** Welcome to the Game of Bump **")
+        Start()
+        MouseClick(Card.btnRegister)
+    End Sub
+
+    ''' <summary>The host's spin for a round: five marble codes, and the board as 25 codes, "." for empty.</summary>
+    Protected Sub Deal(ByVal round As Integer, ByVal marbles As String, Optional ByVal board As String = ".........................")
+        Dim spin As String = marbles & "|" & round & "|0|0|0"
+        For Each code As Char In board
+            spin &= If(code = "."c, "|-1", "|" & code)
+        Next
+        Say("Dealer: ** Get Your Marbles for Round " & round & " **", "ESP from Dealer: Spin|" & Crypt("EncryptSpin", spin & "Z"))
+    End Sub
+
+    ''' <summary>Calls the card's own EncryptSpin or DecryptSpin.</summary>
+    Protected Function Crypt(ByVal name As String, ByVal text As String) As String
+        Return CStr(GetType(Mini_Bump_Card.Form1).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Card, {text}))
+    End Function
+
+    ''' <summary>The report of the last SpinSend line in chat, decrypted.</summary>
+    Protected Function LastReport() As String
+        Dim line As String = Chat.Split(ChrW(10)).Last(Function(l) l.StartsWith("ESP to Dealer: SpinSend|"))
+        Return Crypt("DecryptSpin", line.Substring("ESP to Dealer: SpinSend|".Length))
+    End Function
+
+    ''' <summary>Moves the marble of a holder (0-4) to the board cell named by its row and column.</summary>
+    Protected Sub Place(ByVal holder As Integer, ByVal target As String)
+        Click(CType(Card.Controls("pic" & holder), Control))
+        Click(Cell(target))
+    End Sub
+
+    Protected Function Cell(ByVal name As String) As PictureBox
+        Return CType(Card.Controls("pic" & name), PictureBox)
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If Card IsNot Nothing AndAlso Not Card.IsDisposed Then Answer(DialogResult.Yes, AddressOf Card.Close)

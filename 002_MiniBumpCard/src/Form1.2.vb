@@ -436,7 +436,6 @@ Partial Public Class Form1
         If picMarbleSelected IsNot Nothing Then picMarbleSelected.BorderStyle = BorderStyle.None
         picMarbleSelected = Nothing
         bumpFlag = False
-        flagBoardFull = False
         lblRound.Text = CStr(0)
         lblBumps.Text = CStr(0)
         lblPoints.Text = CStr(0)

@@ -84,7 +84,7 @@ Public MustInherit Class World
 
     ''' <summary>Moves the marble of a holder (0-4) to the board cell named by its row and column.</summary>
     Protected Sub Place(ByVal holder As Integer, ByVal target As String)
-        Click(CType(Card.Controls("pic" & holder), Control))
+        Click(Card.Controls("pic" & holder))
         Click(Cell(target))
     End Sub
 

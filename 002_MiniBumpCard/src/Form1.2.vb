@@ -337,7 +337,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Prefixes "VZones " to the title of every window whose title begins with "MetroWo" and is
-    ''' longer than it. The handles are kept in NamesChanged so UndoRenameVzones can restore them.
+    ''' longer than it, up to the first window of a title that refuses the rename. The handles are
+    ''' kept in NamesChanged so UndoRenameVzones can restore them.
     ''' </summary>
     Private Function RenameToVzones()
 
@@ -366,10 +367,11 @@ Partial Public Class Form1
             TempProc = NamesToChange.Items(ChangeTitle).Text
             strippedproc = FindWindow(vbNullString, TempProc)
             ' Each rename removes the old title, so FindWindow then returns the next window with
-            ' the same title. The loop ends when none is left.
+            ' the same title. The loop ends when none is left, or when a window refuses the rename,
+            ' as FindWindow would keep returning that window.
             Do While strippedproc > 0
 
-                SetWindowText(strippedproc, "VZones " & TempProc.ToString)
+                If SetWindowText(strippedproc, "VZones " & TempProc.ToString) = 0 Then Exit Do
                 NamesChanged.Items.Add(strippedproc)
                 strippedproc = FindWindow(vbNullString, TempProc)
             Loop

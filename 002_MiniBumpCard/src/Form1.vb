@@ -499,24 +499,22 @@ Partial Public Class Form1
     Private Sub CheckforSameBallScore(ByVal picMarble As PictureBox)
         'Check for bump variables.
         Dim bumpCheck As Boolean
-        ' bumpUpDown holds the row result from CheckHorizontalSame and bumpRightLeft the column
-        ' result from CheckVerticalSame.
-        Dim bumpUpDown As Boolean
-        Dim bumpRightLeft As Boolean
+        Dim bumpHorizontal As Boolean
+        Dim bumpVertical As Boolean
         Dim bumpDiagnolMain As Boolean
         Dim bumpDiagnolInverse As Boolean
 
         'Check to see if the checkbumps are true
-        bumpUpDown = CheckHorizontalSame(picMarble)
+        bumpHorizontal = CheckHorizontalSame(picMarble)
         ' All four checks run before any line is cleared. A placement at a crossing can therefore
         ' clear two or more lines and score 2500 for each; pic22 could complete its row, its
         ' column and both diagonals.
-        bumpRightLeft = CheckVerticalSame(picMarble)
+        bumpVertical = CheckVerticalSame(picMarble)
         bumpDiagnolMain = CheckDiagnolSame(picMarble)
         bumpDiagnolInverse = CheckDiagnolLeftSame(picMarble)
 
         'Start the column counter at 0
-        Dim pointsSum As Integer = 0
+        Dim col As Integer = 0
         'Start bumpCheck at false
         bumpCheck = False
 
@@ -531,7 +529,7 @@ Partial Public Class Form1
         Dim n As Integer
 
         'Check if there is a horizontal same.
-        If bumpUpDown Then
+        If bumpHorizontal Then
             'Play the tada sound
             If SoundsOnToolStripMenuItem.Checked Then My.Computer.Audio.Play(Application.StartupPath & "\tada.wav")
 
@@ -565,7 +563,7 @@ Partial Public Class Form1
 
 
         'Check if there is a vertical same
-        If bumpRightLeft Then
+        If bumpVertical Then
             ' Play the tada sound
             If SoundsOnToolStripMenuItem.Checked Then My.Computer.Audio.Play(Application.StartupPath & "\tada.wav")
 
@@ -618,7 +616,7 @@ Partial Public Class Form1
         End If
 
         'Set the column counter to 0
-        pointsSum = 0
+        col = 0
         'Check if there is a inverse diagnol same
         If bumpDiagnolInverse Then
             ' Play the tada sound
@@ -629,11 +627,10 @@ Partial Public Class Form1
 
             'Loop through the diagnol pics and clear the image in them
             For g = 4 To 0 Step -1
-                ' g counts rows down from 4 while pointsSum counts columns up from 0. This clears
-                ' (4, 0), (3, 1), (2, 2), (1, 3) and (0, 4). That is why pointsSum was set back to
-                ' 0 above.
-                picGrid(g, pointsSum).Image = Nothing
-                pointsSum = pointsSum + 1
+                ' g counts rows down from 4 while col counts columns up from 0. This clears (4, 0),
+                ' (3, 1), (2, 2), (1, 3) and (0, 4). That is why col was set back to 0 above.
+                picGrid(g, col).Image = Nothing
+                col = col + 1
             Next
 
 

@@ -119,8 +119,8 @@ Partial Public Class Form1
         Dim i As Integer
         Dim j As Integer
         Dim k As Integer
-        Dim dret As String
-        Dim temp As String
+        Dim title As String
+        Dim message As String
         Dim response As DialogResult
 
         'Start the Dapi dll that will send the message.
@@ -264,11 +264,11 @@ Partial Public Class Form1
             'Otherwise
         Else
             'Warn the user
-            temp = "MetroWorlds is not running!"
-            dret = "MetroWorlds not found!"
+            message = "MetroWorlds is not running!"
+            title = "MetroWorlds not found!"
             ' Close() runs inside Load. FormClosing sees WorldNotFound and returns before the exit
             ' prompt, the settings save and DapiStop.
-            response = MessageBox.Show(temp, dret, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            response = MessageBox.Show(message, title, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
             'Because "X" still exits, make sure that the automatic program get button never runs.
             WorldNotFound = True
@@ -282,8 +282,8 @@ Partial Public Class Form1
     ''' When the form is closing
     ''' </summary>
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Dim dret As String
-        Dim temp As String
+        Dim title As String
+        Dim message As String
         Dim response As DialogResult
 
         'If MetroWorlds was not found at start up
@@ -298,9 +298,9 @@ Partial Public Class Form1
         My.Settings.Save()
 
         'Display a message to make sure the user wants to exit.
-        temp = "Are you sure you want to exit Bump Card?"
-        dret = "Exit Bump Card?"
-        response = MessageBox.Show(temp, dret, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+        message = "Are you sure you want to exit Bump Card?"
+        title = "Exit Bump Card?"
+        response = MessageBox.Show(message, title, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
         If response = DialogResult.No Then
             'Stay in the form
@@ -420,12 +420,12 @@ Partial Public Class Form1
             If SoundsOnToolStripMenuItem.Checked Then My.Computer.Audio.Play(Application.StartupPath & "\place.wav")
 
             'Get the selected marble's points.
-            Dim getImageColor As Integer = GetMarbleImageColorPoint(picMarbleSelected.Image)
+            Dim marblePoints As Integer = GetMarbleImageColorPoint(picMarbleSelected.Image)
             ' The points are read from the holder's image, so this must come before that image is
             ' cleared below.
-            currentPoints = currentPoints + getImageColor
+            currentPoints = currentPoints + marblePoints
             'Update the score
-            lblPoints.Text = (Convert.ToInt32(lblPoints.Text) + getImageColor)
+            lblPoints.Text = (Convert.ToInt32(lblPoints.Text) + marblePoints)
 
             'Clear the selected pic and marble and remove the border
             picMarbleSelected.Image = Nothing
@@ -737,13 +737,13 @@ Partial Public Class Form1
         ' Rainbows are kept apart so they are counted as matches instead of being compared by
         ' image.
         Dim rainbowListHorizontal As List(Of PictureBox) = New List(Of PictureBox)
-        Dim multipliedSame As Integer
+        Dim pcSame As Integer
 
         'Get the row coordinate of where was selected.
         Dim y As Integer = Convert.ToInt32(picMarble.Name(3).ToString)
 
-        'Set the value of multipliedSame to 0
-        multipliedSame = 0
+        'Set the value of pcSame to 0
+        pcSame = 0
 
         'Check each pic marble image with eachother
         For i = y To y
@@ -774,30 +774,30 @@ Partial Public Class Form1
             ' when they hold the same Image object. Rainbows were taken out of this list, so the
             ' marbles on either side of a rainbow are compared as neighbours.
             If Object.Equals(notRainbowListHorizontal(l).Image, notRainbowListHorizontal(l + 1).Image) Then
-                ' multipliedSame reaches 4 only when the scan covered all five cells and every
+                ' pcSame reaches 4 only when the scan covered all five cells and every
                 ' non-rainbow marble among them shares one image. It can never go above 4. Five
                 ' reds give 4 equal pairs. Four reds then a blue give 3. Red, rainbow, red, red,
                 ' red gives 3 pairs plus 1 rainbow, which is 4.
-                multipliedSame = multipliedSame + 1
+                pcSame = pcSame + 1
             End If
         Next
 
         'If there are 4 or 5 rainbows in a list then that would be considered a bump.
         If rainbowListHorizontal.Count = 5 Or rainbowListHorizontal.Count = 4 Then
             'Add just the amount of rainbows minus 1 since I already added one.
-            multipliedSame = multipliedSame + rainbowListHorizontal.Count - 1
+            pcSame = pcSame + rainbowListHorizontal.Count - 1
             'Proces just at least 1 item.
-            If notRainbowListHorizontal.Count = 1 Then multipliedSame = multipliedSame + 1
+            If notRainbowListHorizontal.Count = 1 Then pcSame = pcSame + 1
             'Or else just process the amount of marbles in the rainbowList
         Else
             ' Fewer than four rainbows add one each. With four or five, one less is added, plus
             ' one when exactly one other marble was collected. So four rainbows and a red score 4,
             ' and five rainbows score 4, but four rainbows alone score 3.
-            multipliedSame = multipliedSame + rainbowListHorizontal.Count
+            pcSame = pcSame + rainbowListHorizontal.Count
         End If
 
         'If pc is 4 then return that there was a bump.
-        If multipliedSame = 4 Then
+        If pcSame = 4 Then
             'Bump
             Return True
         Else

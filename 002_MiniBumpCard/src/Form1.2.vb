@@ -344,8 +344,8 @@ Partial Public Class Form1
 
         Dim Process1 As Process
         Dim ProcessArray() As Process
-        Dim searcheditem, TempProc As String
-        Dim strippedproc As Integer
+        Dim searcheditem, windowTitle As String
+        Dim windowHandle As Integer
         ' Both lists are cleared first, so an undo only touches windows renamed by this call.
         NamesChanged.Items.Clear()
         NamesToChange.Items.Clear()
@@ -353,10 +353,10 @@ Partial Public Class Form1
         ProcessArray = Process.GetProcesses()
 
         For Each Process1 In ProcessArray
-            TempProc = Process1.MainWindowTitle.ToString
-            If Not (TempProc.Length <= searcheditem.Length) Then
-                If Not (Mid(TempProc, 1, searcheditem.Length) <> searcheditem) Then
-                    strippedproc = FindWindow(vbNullString, Process1.MainWindowTitle)
+            windowTitle = Process1.MainWindowTitle
+            If Not (windowTitle.Length <= searcheditem.Length) Then
+                If Not (Mid(windowTitle, 1, searcheditem.Length) <> searcheditem) Then
+                    windowHandle = FindWindow(vbNullString, Process1.MainWindowTitle)
                     NamesToChange.Items.Add(Process1.MainWindowTitle)
                 End If
             End If
@@ -364,16 +364,16 @@ Partial Public Class Form1
 
         Dim ChangeTitle As Integer
         For ChangeTitle = 0 To NamesToChange.Items.Count - 1
-            TempProc = NamesToChange.Items(ChangeTitle).Text
-            strippedproc = FindWindow(vbNullString, TempProc)
+            windowTitle = NamesToChange.Items(ChangeTitle).Text
+            windowHandle = FindWindow(vbNullString, windowTitle)
             ' Each rename removes the old title, so FindWindow then returns the next window with
             ' the same title. The loop ends when none is left, or when a window refuses the rename,
             ' as FindWindow would keep returning that window.
-            Do While strippedproc > 0
+            Do While windowHandle > 0
 
-                If SetWindowText(strippedproc, "VZones " & TempProc.ToString) = 0 Then Exit Do
-                NamesChanged.Items.Add(strippedproc)
-                strippedproc = FindWindow(vbNullString, TempProc)
+                If SetWindowText(windowHandle, "VZones " & windowTitle) = 0 Then Exit Do
+                NamesChanged.Items.Add(windowHandle)
+                windowHandle = FindWindow(vbNullString, windowTitle)
             Loop
 
 
@@ -385,18 +385,18 @@ Partial Public Class Form1
         Dim ChangeTitle As Integer
         Dim HWND As Integer
         Dim TheTitle As String
-        Dim IsCaption As Long
+        Dim TitleLength As Long
 
         ' The title length is read first so the buffer can hold it plus the terminating null.
         For ChangeTitle = 0 To NamesChanged.Items.Count - 1
             HWND = NamesChanged.Items.Item(ChangeTitle).Text
             If HWND > 0 Then
-                IsCaption = SendMessageByNum(HWND, WM_GETTEXTLENGTH, 0, 0)       'get the text length
-                TheTitle = Space(IsCaption + 1)                                 'make a string big enough to hold the text
-                IsCaption = SendMessageByString(HWND, WM_GETTEXT, IsCaption + 1, TheTitle)  'get the text
+                TitleLength = SendMessageByNum(HWND, WM_GETTEXTLENGTH, 0, 0)       'get the text length
+                TheTitle = Space(TitleLength + 1)                                 'make a string big enough to hold the text
+                TitleLength = SendMessageByString(HWND, WM_GETTEXT, TitleLength + 1, TheTitle)  'get the text
                 ' Mid from position 8 drops the first 7 characters, the length of "VZones ".
                 TheTitle = Mid(TheTitle, 8)                                 'strip off the "VZones "
-                IsCaption = SetWindowText(HWND, TheTitle)                       'change the titlebar
+                SetWindowText(HWND, TheTitle)                                   'change the titlebar
 
             End If
         Next ChangeTitle

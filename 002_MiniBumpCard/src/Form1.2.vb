@@ -220,7 +220,7 @@ Partial Public Class Form1
             ' cell already starts with one.
             Dim spinSend As String = currentBumps & "|" & currentPoints & "|" & currentRainbows.ToString & "|" & _
                 currentBlacks.ToString & "|" & currentBullies.ToString & spinBoardBalls & "|" & lblRound.Text & "|" & lastChar
-            DapiESP("" & Me.RichTextBox2.Text, "SpinSend|" & EncryptSpin(spinSend), 5000)
+            DapiESP(Me.RichTextBox2.Text, "SpinSend|" & EncryptSpin(spinSend), 5000)
             currentBlacks = 0 ' next round so reset current to zero
             currentRainbows = 0
             currentBullies = 0
@@ -250,16 +250,10 @@ Partial Public Class Form1
                 Continue For
             End If
 
-            Dim array1 As String() = strLine.Split(New [Char]() {":"c})
-            Dim HostName As String = array1(0).Substring(0)
+            Dim lineParts As String() = strLine.Split(New [Char]() {":"c})
+            Dim HostName As String = lineParts(0)
 
-            Dim Found = True
-
-            If Not Found Then
-                Exit For
-            End If
-
-            DapiESP("" & HostName, "Register me please!", 5000)
+            DapiESP(HostName, "Register me please!", 5000)
             Me.RichTextBox2.Text = HostName
 
             btnRegister.Enabled = False
@@ -486,18 +480,12 @@ Partial Public Class Form1
                 Continue For
             End If
 
-            Dim array1 As String() = strLine.Split(New [Char]() {":"c})
-            Dim strHostName As String = array1(0)
-            Dim strRoundNumList As String = array1(1)
-            Dim array2 As String() = Split(strRoundNumList, " ")
+            Dim lineParts As String() = strLine.Split(New [Char]() {":"c})
+            Dim strRoundNumList As String = lineParts(1)
+            Dim roundWords As String() = Split(strRoundNumList, " ")
             ' The round is the eighth space-separated word after the first colon. Left keeps at
             ' most two characters, so rounds up to 99 fit.
-            Dim strRoundNum As String = Strings.Left(array2(7), 2)
-            Dim Found = True
-
-            If Not Found Then
-                Exit For
-            End If
+            Dim strRoundNum As String = Strings.Left(roundWords(7), 2)
             My.Settings.StartRound = strRoundNum
 
             Exit For
@@ -736,7 +724,7 @@ Partial Public Class Form1
         Dim spinSend As String = 0 & "|" & 0 & "|" & 0 & "|" & _
                 0 & "|" & 1 & spinBoardBalls & "|" & lblRound.Text & "|" & lastChar
 
-        DapiESP("" & Me.RichTextBox2.Text, "SpinSend|" & EncryptSpin(spinSend), 5000)
+        DapiESP(Me.RichTextBox2.Text, "SpinSend|" & EncryptSpin(spinSend), 5000)
         lblBully.Text = (CInt(lblBully.Text) + 1).ToString
         currentBlacks = 0 ' next round so reset current to zero
         currentRainbows = 0
@@ -771,7 +759,7 @@ Partial Public Class Form1
         Dim spinBoardBalls As String = GetBoardBalls()
         Dim spinSend As String = currentBumps & "|" & currentPoints & "|" & currentRainbows.ToString & "|" & _
                 currentBlacks.ToString & "|" & currentBullies.ToString & spinBoardBalls & "|" & lblRound.Text & "|" & lastChar
-        DapiESP("" & Me.RichTextBox2.Text, "SpinSend|" & EncryptSpin(spinSend), 5000)
+        DapiESP(Me.RichTextBox2.Text, "SpinSend|" & EncryptSpin(spinSend), 5000)
         currentBlacks = 0 ' next round so reset current to zero
         currentRainbows = 0
         currentBullies = 0

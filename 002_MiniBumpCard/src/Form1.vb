@@ -825,7 +825,7 @@ Partial Public Class Form1
         rainbowListVertical = New List(Of PictureBox)
 
         'Check each pic marble image with eachother
-        For i = 0 To (picGrid.GetUpperBound(0) - 0)
+        For i = 0 To picGrid.GetUpperBound(0)
             ' Exit For below leaves only this one-cell inner loop, not the row loop. An empty,
             ' black or bully cell is skipped and the scan carries on down the column. Any skipped
             ' cell keeps pcSame under 4, so a bump still needs all five cells filled.

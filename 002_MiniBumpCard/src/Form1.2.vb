@@ -524,7 +524,7 @@ Partial Public Class Form1
         blackMarbles = 0
         bullyMarbles = 0
         rainbowMarbles = 0
-        Dim newSpins As String = "ESP from " & Me.RichTextBox2.Text & ": Spin|"
+        Dim spinPrefix As String = "ESP from " & Me.RichTextBox2.Text & ": Spin|"
 
         'loops from the bottom of textbox looking for the host's board spin
 
@@ -532,10 +532,10 @@ Partial Public Class Form1
         For i1 = Me.RichTextBox1.Lines.Length - 1 To 0 Step -1
             Dim strLine As String = Me.RichTextBox1.Lines(i1)
 
-            If strLine.StartsWith(newSpins) Then
+            If strLine.StartsWith(spinPrefix) Then
 
                 ' Take the spin string then parse numbers and populate board images and marbles
-                boardBalls = strLine.Substring(newSpins.Length)
+                boardBalls = strLine.Substring(spinPrefix.Length)
                 parsingBalls = boardBalls.Split(New Char() {"|"c})
                 ' The field after "Spin|" is decrypted as one unit. Rounds, bumps, points and the
                 ' board cells all come from inside it, so every index below depends on that
@@ -584,7 +584,7 @@ Partial Public Class Form1
                 For i = 5 To parsingSpin.Length - 1
                     parsingBoard = parsingBoard & "|" & parsingSpin(i)
                 Next i
-                Dim parsingPoints As String() = parsingBoard.Split(New Char() {"|"c})
+                Dim boardCells As String() = parsingBoard.Split(New Char() {"|"c})
 
                 ' clear board
 
@@ -594,7 +594,7 @@ Partial Public Class Form1
                     Next
                 Next
 
-                ' Start at 1 because element 0 of parsingPoints is the empty string before the
+                ' Start at 1 because element 0 of boardCells is the empty string before the
                 ' leading "|".
                 j = 1
 
@@ -603,7 +603,7 @@ Partial Public Class Form1
                 ' to one loop's order must be made in the other too.
                 For x = 0 To picGrid.GetUpperBound(0)
                     For y = 0 To picGrid.GetUpperBound(1)
-                        boardRack = parsingPoints(j)
+                        boardRack = boardCells(j)
                         ' Only the first character of a cell is read. An empty cell arrives as
                         ' "-1", and its "-" leaves the cell blank. A colored cell must therefore
                         ' be a single digit.
